@@ -84,7 +84,7 @@ Partial Class frmTest
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(125, &H7FFF)
+        Me.Button1.Location = New System.Drawing.Point(125, 131)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(75, 23)
         Me.Button1.TabIndex = 2

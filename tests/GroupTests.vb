@@ -31,9 +31,9 @@ Public Class GroupTests
             Assert.Equal(New Point(1, 1292), buttons("Down 50").Location)
             Assert.Equal(New Point(78, 67), buttons("Right 2").Location)
             Assert.Equal(New Point(3774, 67), buttons("Right 50").Location)
-            ' Scrolled to the far end, the last button of the row and the designer's Button1 are in view.
-            CType(group, ScrollableControl).AutoScrollPosition = New Point(100000, 100000)
+            ' The designer's Button1 is in view unscrolled; scrolled to the far end, so is the last button of the row.
             Assert.InRange(group.Controls("Button1").Bottom, 0, group.ClientSize.Height)
+            CType(group, ScrollableControl).AutoScrollPosition = New Point(100000, 100000)
             Assert.InRange(buttons("Right 50").Right, 0, group.ClientSize.Width)
         End Using
     End Sub
