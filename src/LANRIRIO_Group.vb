@@ -160,7 +160,6 @@ Public Class LANRIRIO_Group
         Dim top As Integer = 0
         If mHeadVisible = gbEVis.[True] Then top = HeadBounds().Bottom
         Me.Padding = New Padding(Me.Padding.Left, top, Me.Padding.Right, Me.Padding.Bottom)
-        Me.PerformLayout()
         Me.Invalidate()
     End Sub
 
