@@ -14,7 +14,6 @@ Public Class frmTest
         For i = 1 To 49
             arrButtons(i) = New Button
             arrButtons(i).Text = "Down " & CStr(i + 1)
-            ' Default height 23 gives Top 67+23+2 = 92 for the second button.
             arrButtons(i).Top = arrButtons(i - 1).Top + arrButtons(i - 1).Height + 2
             arrButtons(i).Left = 1
             Me.LanriRio_Group1.Controls.Add(arrButtons(i))
